@@ -8,8 +8,8 @@ Namespace MessagingToolkit.QRCode.Codec
     Public Class QRCodeEncoder
 
         Public Function Encode(content As String) As Bitmap
-            Using generator As New QRCodeGenerator(), data As QRCodeData = generator.CreateQrCode(content, QRCodeGenerator.ECCLevel.M)
-                Return New QRCoder.QRCode(data).GetGraphic(4)
+            Using generator As New QRCodeGenerator(), data As QRCodeData = generator.CreateQrCode(content, QRCodeGenerator.ECCLevel.M), code As New QRCoder.QRCode(data)
+                Return code.GetGraphic(4)
             End Using
         End Function
 
