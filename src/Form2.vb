@@ -3,8 +3,11 @@ Imports MessagingToolkit.QRCode.Codec
 Public Class Form2
     Dim drag As Boolean
     Dim mousex, mousey As Integer
+    Dim dragStart As Point
     Dim QR As New QRCodeEncoder
     Private Sub Form2_MouseClick(sender As Object, e As MouseEventArgs) Handles Me.MouseClick
+        ' The release that ends a drag which moved the form is no click on the link.
+        If Me.Location <> dragStart Then Return
         Dim myurl As String = "https://www.youtube.com/channel/UCexamplechannel"
         Process.Start(myurl)
 
@@ -12,6 +15,7 @@ Public Class Form2
 
     Private Sub Form2_MouseDown(sender As Object, e As MouseEventArgs) Handles Me.MouseDown
         drag = True
+        dragStart = Me.Location
         ' This keeps the cursor's offset from the form's top-left corner, so the borderless form
         ' moves without jumping to the pointer.
         mousex = Windows.Forms.Cursor.Position.X - Me.Left

@@ -31,9 +31,10 @@ Public Class Form3
         PicQRcode.Parent = Pic_ALL
     End Sub
     ''' <summary>
-    ''' Any click on the bare form opens the link, including the release at the end of a drag.
+    ''' A click on the bare form opens the link; the release that ends a drag which moved the form does not.
     ''' </summary>
     Private Sub Form3_MouseClick(sender As Object, e As MouseEventArgs) Handles MyBase.MouseClick
+        If Me.Location <> dragStart Then Exit Sub
         Dim webAddress As String = "https://www.youtube.com/channel/EXAMPLE_CHANNEL"
         Process.Start(webAddress)
     End Sub
@@ -41,8 +42,10 @@ Public Class Form3
     Dim drag As Boolean
     Dim mousex As Integer
     Dim mousey As Integer
+    Dim dragStart As Point
     Private Sub Form3_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseDown
         drag = True
+        dragStart = Me.Location
         ' The form has no border, so this drag moves it. Storing the cursor's offset from the
         ' form's top-left corner keeps the form from jumping under the pointer.
         mousex = Windows.Forms.Cursor.Position.X - Me.Left

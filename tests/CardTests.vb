@@ -81,6 +81,9 @@ Public Class CardTests
         Cursor.Position = New Point(330, 350)
         Raise(card, "MouseMove", mouse)
         Assert.Equal(New Point(start.X + 30, start.Y + 50), card.Location)
+        ' Windows raises MouseClick on the release, before MouseUp; after a drag it opens no link
+        ' (under Mono Process.Start would throw here).
+        Raise(card, "MouseClick", mouse)
         Raise(card, "MouseUp", mouse)
         Cursor.Position = New Point(200, 200)
         Raise(card, "MouseMove", mouse)
