@@ -116,7 +116,7 @@ Public Class Form2
     Private Sub btn_save_Click(sender As Object, e As EventArgs) Handles btn_save.Click
         Dim dialog As New SaveFileDialog With {
             .Title = "SAVE  FILE",
-            .Filter = "JPG FILES|*.jpg|PNG FILES|*png"
+            .Filter = "JPG FILES|*.jpg|PNG FILES|*.png"
         }
         If dialog.ShowDialog() <> DialogResult.OK Then
             Return
@@ -125,13 +125,13 @@ Public Class Form2
         ' DrawToBitmap also draws child controls, so the saved image holds the card with every
         ' reparented overlay.
         Pic_full.DrawToBitmap(bmp, Pic_full.ClientRectangle)
-        bmp.Save(dialog.FileName)
+        bmp.Save(dialog.FileName, If(dialog.FilterIndex = 2, Imaging.ImageFormat.Png, Imaging.ImageFormat.Jpeg))
     End Sub
 
     Private Sub BtnLoad_Click(sender As Object, e As EventArgs) Handles BtnLoad.Click
         Dim dialog As New OpenFileDialog With {
              .Title = "OPEN PICTUR FILE",
-            .Filter = "JPG FILES|*.jpg|PNG FILES|*png"
+            .Filter = "JPG FILES|*.jpg|PNG FILES|*.png"
         }
         If dialog.ShowDialog() <> DialogResult.OK Then
             Return

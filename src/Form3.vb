@@ -76,7 +76,7 @@ Public Class Form3
         Dim [OF] As OpenFileDialog = New OpenFileDialog
         With [OF]
             .Title = "OPEN PICTUR FILE"
-            .Filter = "JPG FILES|*.jpg|PNG FILES|*png"
+            .Filter = "JPG FILES|*.jpg|PNG FILES|*.png"
             If .ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
             PicVisage.Load(.FileName)
         End With
@@ -85,13 +85,13 @@ Public Class Form3
         Dim SF As SaveFileDialog = New SaveFileDialog
         With SF
             .Title = "SAVE  FILE"
-            .Filter = "JPG FILES|*.jpg|PNG FILES|*png"
+            .Filter = "JPG FILES|*.jpg|PNG FILES|*.png"
             If .ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
             ' The bitmap takes Pic_ALL's on-screen size, so the card is saved at 600 by 316
             ' whatever the size of the background image.
             Dim bmp As Bitmap = New Bitmap(Pic_ALL.Width, Pic_ALL.Height)
             Pic_ALL.DrawToBitmap(bmp, Pic_ALL.ClientRectangle)
-            bmp.Save(.FileName)
+            bmp.Save(.FileName, If(.FilterIndex = 2, Imaging.ImageFormat.Png, Imaging.ImageFormat.Jpeg))
         End With
 
     End Sub
