@@ -75,7 +75,9 @@ Public Class Form2
         Try
             ' This re-encodes on every change. If the encoder throws, the message is shown and the
             ' previous QR image stays.
+            Dim previous As Image = Pic_QRCode.Image
             Pic_QRCode.Image = QR.Encode(txt_Id.Text)
+            If previous IsNot Nothing Then previous.Dispose()
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         End Try
@@ -126,6 +128,7 @@ Public Class Form2
         ' reparented overlay.
         Pic_full.DrawToBitmap(bmp, Pic_full.ClientRectangle)
         bmp.Save(dialog.FileName, If(dialog.FilterIndex = 2, Imaging.ImageFormat.Png, Imaging.ImageFormat.Jpeg))
+        bmp.Dispose()
     End Sub
 
     Private Sub BtnLoad_Click(sender As Object, e As EventArgs) Handles BtnLoad.Click

@@ -92,6 +92,7 @@ Public Class Form3
             Dim bmp As Bitmap = New Bitmap(Pic_ALL.Width, Pic_ALL.Height)
             Pic_ALL.DrawToBitmap(bmp, Pic_ALL.ClientRectangle)
             bmp.Save(.FileName, If(.FilterIndex = 2, Imaging.ImageFormat.Png, Imaging.ImageFormat.Jpeg))
+            bmp.Dispose()
         End With
 
     End Sub
@@ -117,7 +118,9 @@ Public Class Form3
         ' This runs on every change. An encoding failure shows a message and leaves the previous
         ' QR image in place.
         Try
+            Dim previous As Image = PicQRcode.Image
             PicQRcode.Image = QR.Encode(Txt_id.Text)
+            If previous IsNot Nothing Then previous.Dispose()
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         End Try
