@@ -24,9 +24,9 @@ Partial Class MDIParent1
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
         Me.MenuStrip = New System.Windows.Forms.MenuStrip()
-        Me.EditToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.EditMenu = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ViewMenu = New System.Windows.Forms.ToolStripMenuItem()
+        Me.CloseMenu = New System.Windows.Forms.ToolStripMenuItem()
+        Me.FacebookMenu = New System.Windows.Forms.ToolStripMenuItem()
+        Me.GoogleMenu = New System.Windows.Forms.ToolStripMenuItem()
         Me.HelpMenu = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolTip = New System.Windows.Forms.ToolTip(Me.components)
         Me.MenuStrip.SuspendLayout()
@@ -36,7 +36,7 @@ Partial Class MDIParent1
         '
         Me.MenuStrip.BackColor = System.Drawing.Color.Gold
         Me.MenuStrip.Dock = System.Windows.Forms.DockStyle.Bottom
-        Me.MenuStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.EditToolStripMenuItem, Me.EditMenu, Me.ViewMenu, Me.HelpMenu})
+        Me.MenuStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CloseMenu, Me.FacebookMenu, Me.GoogleMenu, Me.HelpMenu})
         Me.MenuStrip.LayoutStyle = System.Windows.Forms.ToolStripLayoutStyle.Flow
         Me.MenuStrip.Location = New System.Drawing.Point(0, 477)
         Me.MenuStrip.Name = "MenuStrip"
@@ -44,23 +44,23 @@ Partial Class MDIParent1
         Me.MenuStrip.TabIndex = 5
         Me.MenuStrip.Text = "MenuStrip"
         '
-        'EditToolStripMenuItem
+        'CloseMenu
         '
-        Me.EditToolStripMenuItem.Name = "EditToolStripMenuItem"
-        Me.EditToolStripMenuItem.Size = New System.Drawing.Size(48, 19)
-        Me.EditToolStripMenuItem.Text = "&Close"
+        Me.CloseMenu.Name = "CloseMenu"
+        Me.CloseMenu.Size = New System.Drawing.Size(48, 19)
+        Me.CloseMenu.Text = "&Close"
         '
-        'EditMenu
+        'FacebookMenu
         '
-        Me.EditMenu.Name = "EditMenu"
-        Me.EditMenu.Size = New System.Drawing.Size(112, 19)
-        Me.EditMenu.Text = "&FaceBook Card ID"
+        Me.FacebookMenu.Name = "FacebookMenu"
+        Me.FacebookMenu.Size = New System.Drawing.Size(112, 19)
+        Me.FacebookMenu.Text = "&FaceBook Card ID"
         '
-        'ViewMenu
+        'GoogleMenu
         '
-        Me.ViewMenu.Name = "ViewMenu"
-        Me.ViewMenu.Size = New System.Drawing.Size(100, 19)
-        Me.ViewMenu.Text = "&GooGle Card ID"
+        Me.GoogleMenu.Name = "GoogleMenu"
+        Me.GoogleMenu.Size = New System.Drawing.Size(100, 19)
+        Me.GoogleMenu.Text = "&GooGle Card ID"
         '
         'HelpMenu
         '
@@ -88,8 +88,8 @@ Partial Class MDIParent1
     Friend WithEvents HelpMenu As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolTip As System.Windows.Forms.ToolTip
     Friend WithEvents MenuStrip As System.Windows.Forms.MenuStrip
-    Friend WithEvents EditMenu As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ViewMenu As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents EditToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FacebookMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GoogleMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CloseMenu As System.Windows.Forms.ToolStripMenuItem
 
 End Class

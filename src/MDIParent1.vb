@@ -2,7 +2,7 @@ Imports System.Windows.Forms
 
 Public Class MDIParent1
 
-    Private Sub EditMenu_Click(sender As Object, e As EventArgs) Handles EditMenu.Click
+    Private Sub FacebookMenu_Click(sender As Object, e As EventArgs) Handles FacebookMenu.Click
         ' Set MdiParent before Show so the card window opens inside this parent, not as a separate
         ' top-level window.
         Form3.MdiParent = Me
@@ -12,7 +12,7 @@ Public Class MDIParent1
         Form3.Show()
     End Sub
 
-    Private Sub ViewMenu_Click(sender As Object, e As EventArgs) Handles ViewMenu.Click
+    Private Sub GoogleMenu_Click(sender As Object, e As EventArgs) Handles GoogleMenu.Click
         Form2.MdiParent = Me
         Form2.WindowState = FormWindowState.Normal
 
@@ -20,7 +20,7 @@ Public Class MDIParent1
         Form2.Show()
     End Sub
 
-    Private Sub EditToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles EditToolStripMenuItem.Click
+    Private Sub CloseMenu_Click(sender As Object, e As EventArgs) Handles CloseMenu.Click
         ' Closing the MDI parent also closes every open child card window.
         Close()
     End Sub

@@ -100,27 +100,27 @@ Public Class CardTests
 
     <Fact>
     Public Sub MenuOpensCardsInsideAndCloseClosesAll()
-        Parent.EditMenu.PerformClick()
+        Parent.FacebookMenu.PerformClick()
         Dim facebook As Form3 = Forms.Form3
         Assert.Same(Parent, facebook.MdiParent)
         Assert.True(facebook.Visible)
-        Parent.ViewMenu.PerformClick()
+        Parent.GoogleMenu.PerformClick()
         Dim google As Form2 = Forms.Form2
         Assert.Same(Parent, google.MdiParent)
         Assert.True(google.Visible)
-        Parent.EditToolStripMenuItem.PerformClick()
+        Parent.CloseMenu.PerformClick()
         Assert.True(Parent.IsDisposed)
         Assert.True(facebook.IsDisposed)
         Assert.True(google.IsDisposed)
     End Sub
 
     Private Function OpenGoogle() As Form2
-        Parent.ViewMenu.PerformClick()
+        Parent.GoogleMenu.PerformClick()
         Return Forms.Form2
     End Function
 
     Private Function OpenFacebook() As Form3
-        Parent.EditMenu.PerformClick()
+        Parent.FacebookMenu.PerformClick()
         Return Forms.Form3
     End Function
 
